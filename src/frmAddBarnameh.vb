@@ -226,7 +226,7 @@ Public Class frmAddBarnameh
 
     End Sub
 
-    Private Sub txtVahed_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtVahed_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZarfiyat.KeyPress
         If (Not Char.IsDigit(e.KeyChar)) And (Convert.ToInt16(e.KeyChar) <> 8) Then
             e.Handled = True
         End If
