@@ -2,9 +2,6 @@
 ' the forms use, compiled into University where Windows is not. Every command goes on to SQLite
 ' through Mono.Data.Sqlite; "Initial Catalog=University" opens the file University.db in the
 ' current directory. "?" markers are bound by position, as OLE DB does.
-Imports System.Data.Common
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 
