@@ -108,7 +108,7 @@ Public Class frmAddBarnameh
             Me.OleDbDataAdapter1.InsertCommand.Connection.Close()
             Return False
         End Try
-        ' Rows(0) is read on the assumption that the fill returned the entry for this Id.
+        If DataSet11.Barnameh.Rows.Count = 0 Then Return False
         Me.txtDarsId.Text = Convert.ToString(DataSet11.Barnameh.Rows(0).Item("Dars"))
         Me.lblDArsName.Text = Convert.ToString(DataSet11.Barnameh.Rows(0).Item("DarsName"))
         Me.txtOstadId.Text = Convert.ToString(DataSet11.Barnameh.Rows(0).Item("ostad"))
@@ -169,7 +169,8 @@ Public Class frmAddBarnameh
         If txtZarfiyat.Text = "" Then MsgBox("ظرفیت کلاس را مشخص کنيد") : Exit Sub
         ' Capacity is at most three characters, so "000" is rejected here as zero while "050"
         ' passes as 50.
-        If Convert.ToDouble(txtZarfiyat.Text) = 0 Then
+        Dim dblZarfiyat As Double
+        If Not Double.TryParse(txtZarfiyat.Text, dblZarfiyat) OrElse dblZarfiyat = 0 Then
             MsgBox("ظرفیت کلاس را صحيح وارد کنيد")
             Exit Sub
         End If

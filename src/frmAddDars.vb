@@ -90,6 +90,7 @@ Public Class frmAddDars
             Me.OleDbDataAdapter1.InsertCommand.Connection.Close()
             Return False
         End Try
+        If Me.DataSet11.Dars.Rows.Count = 0 Then Return False
 
         Me.txtId.Text = Convert.ToString(Me.DataSet11.Dars.Rows(0).Item("DarsId"))
         Me.txtName.Text = Convert.ToString(Me.DataSet11.Dars.Rows(0).Item("DarsName"))
@@ -116,7 +117,8 @@ Public Class frmAddDars
             MsgBox("تعداد واحد درس را مشخص کنيد")
             Exit Sub
         End If
-        If Convert.ToDouble(Me.txtVahed.Text) = 0 Then
+        Dim dblVahed As Double
+        If Not Double.TryParse(Me.txtVahed.Text, dblVahed) OrElse dblVahed = 0 Then
             MsgBox("تعداد واحد درس را صحيح وارد کنيد")
             Exit Sub
         End If

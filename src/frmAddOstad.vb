@@ -77,6 +77,7 @@ Public Class frmAddOstad
             OleDbDataAdapter1.InsertCommand.Connection.Close()
             Return False
         End Try
+        If DataSet11.Ostad.Rows.Count = 0 Then Return False
         txtOstadId.Text = Convert.ToString(DataSet11.Ostad.Rows(0).Item("ostadId"))
         txtName.Text = Convert.ToString(DataSet11.Ostad.Rows(0).Item("OstadName"))
         txtFamily.Text = Convert.ToString(DataSet11.Ostad.Rows(0).Item("OstadFamily"))

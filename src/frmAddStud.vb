@@ -87,7 +87,7 @@ Public Class frmAddStud
 
     ''' <summary>
     ''' Fills the text boxes from the first row returned for strID. Returns False when the query
-    ''' fails.
+    ''' fails or finds no student.
     ''' </summary>
     Private Function Select_Student(ByVal strID As String) As Boolean
         OleDbDataAdapter1.SelectCommand.CommandText = _
@@ -101,6 +101,7 @@ Public Class frmAddStud
             OleDbDataAdapter1.InsertCommand.Connection.Close()
             Return False
         End Try
+        If DataSet11.Student.Rows.Count = 0 Then Return False
         txtStudId.Text = Convert.ToString(DataSet11.Student.Rows(0)("studId"))
         txtName.Text = Convert.ToString(DataSet11.Student.Rows(0)("Name"))
         txtFamily.Text = Convert.ToString(DataSet11.Student.Rows(0)("Family"))
@@ -113,6 +114,7 @@ Public Class frmAddStud
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         ' Only the first empty field is reported. Father's name and field of study may be left
         ' empty.
+        Dim dblMoadel As Double
         If txtStudId.Text = "" Then
             MsgBox("شماره دانشجويي را وارد کنيد")
             Return
@@ -125,7 +127,7 @@ Public Class frmAddStud
         ElseIf txtMoadel.Text = "" Then
             MsgBox("معدل ترم قبل دانشجو را وارد کنيد")
             Return
-        ElseIf Convert.ToDouble(txtMoadel.Text) > 20 Then
+        ElseIf Not Double.TryParse(txtMoadel.Text, dblMoadel) OrElse dblMoadel > 20 Then
             MsgBox("معدل ترم را صحيح وارد کنيد")
             Return
         End If

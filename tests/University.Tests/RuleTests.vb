@@ -31,24 +31,31 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub AnAverageOver20AndZeroUnitsOrCapacityAreRefused()
+    Public Sub OutOfRangeOrMalformedAveragesUnitsAndCapacitiesAreRefused()
         Dim stud As frmAddStud = Open(Of frmAddStud)()
         stud.txtStudId.Text = "1001"
         stud.txtName.Text = "Sara"
         stud.txtFamily.Text = "Karimi"
         stud.txtMoadel.Text = "20.5"
         stud.btnOk.PerformClick()
+        stud.txtMoadel.Text = "18..5"
+        stud.btnOk.PerformClick()
         Dim dars As frmAddDars = Open(Of frmAddDars)()
         dars.txtId.Text = "7"
         dars.txtName.Text = "Math"
         dars.txtVahed.Text = "0"
+        dars.btnOk.PerformClick()
+        dars.txtVahed.Text = "۳"
         dars.btnOk.PerformClick()
         Dim barnameh As frmAddBarnameh = Open(Of frmAddBarnameh)()
         barnameh.txtDarsId.Text = "7"
         barnameh.txtOstadId.Text = "12"
         barnameh.txtZarfiyat.Text = "000"
         barnameh.btnOk.PerformClick()
-        Assert.Equal({"معدل ترم را صحيح وارد کنيد", "تعداد واحد درس را صحيح وارد کنيد", "ظرفیت کلاس را صحيح وارد کنيد"}, Messages)
+        barnameh.txtZarfiyat.Text = "۲۰"
+        barnameh.btnOk.PerformClick()
+        Assert.Equal({"معدل ترم را صحيح وارد کنيد", "معدل ترم را صحيح وارد کنيد", "تعداد واحد درس را صحيح وارد کنيد",
+                      "تعداد واحد درس را صحيح وارد کنيد", "ظرفیت کلاس را صحيح وارد کنيد", "ظرفیت کلاس را صحيح وارد کنيد"}, Messages)
         Assert.Equal(0L, Rows())
     End Sub
 

@@ -34,6 +34,7 @@ Public Class StudentTests
         Assert.True(frm.IsDisposed)
         Assert.Equal("Sara  19.0", Run("SELECT Name||' '||Father||' '||Moadel FROM Student WHERE StudId=?", 1002))
         Assert.Equal(0L, Run("SELECT count(*) FROM Student WHERE StudId=?", 1001))
+        Assert.False(Open(Of frmAddStud)("1001").btnOk.Enabled)
     End Sub
 
     <Fact>
