@@ -204,6 +204,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Inherits DbDataAdapter
 
+        ' Nothing raises this: only Update would, and the forms never call it.
         Public Event RowUpdated(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs)
 
         Public Shadows Property SelectCommand() As OleDbCommand
@@ -224,32 +225,10 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public Shadows Property UpdateCommand() As OleDbCommand
-            Get
-                Return CType(MyBase.UpdateCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Protected Overrides Function CreateRowUpdatedEvent(ByVal dataRow As DataRow, ByVal command As IDbCommand, _
-            ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping) As RowUpdatedEventArgs
-            Return New OleDbRowUpdatedEventArgs(dataRow, command, statementType, tableMapping)
-        End Function
-
-        Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
-            RaiseEvent RowUpdated(Me, CType(value, OleDbRowUpdatedEventArgs))
-        End Sub
     End Class
 
-    Public Class OleDbRowUpdatedEventArgs
-        Inherits RowUpdatedEventArgs
-
-        Public Sub New(ByVal dataRow As DataRow, ByVal command As IDbCommand, _
-            ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping)
-            MyBase.New(dataRow, command, statementType, tableMapping)
-        End Sub
+    Public NotInheritable Class OleDbRowUpdatedEventArgs
+        Inherits EventArgs
     End Class
 
     Public NotInheritable Class OleDbInfoMessageEventArgs
