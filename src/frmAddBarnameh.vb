@@ -206,7 +206,7 @@ Public Class frmAddBarnameh
 
     End Sub
 
-    Private Sub frmAddStud_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAddBarnameh_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' This replaces the designer's connection string. It must run before Select_Barnameh
         ' below, because that is the first query to use the connection.
@@ -227,7 +227,7 @@ Public Class frmAddBarnameh
 
     End Sub
 
-    Private Sub txtVahed_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZarfiyat.KeyPress
+    Private Sub txtZarfiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZarfiyat.KeyPress
         If (Not Char.IsDigit(e.KeyChar)) And (Convert.ToInt16(e.KeyChar) <> 8) Then
             e.Handled = True
         End If

@@ -35,8 +35,8 @@ Public Class frmAddDars
             Me.OleDbDataAdapter1.InsertCommand.Connection.Open()
             Me.OleDbDataAdapter1.InsertCommand.ExecuteNonQuery()
             Me.OleDbDataAdapter1.InsertCommand.Connection.Close()
-        Catch ox As OleDb.OleDbException
-            MsgBox(ox.Message)
+        Catch ex As OleDb.OleDbException
+            MsgBox(ex.Message)
             ' Close here so the next Open on this shared connection does not fail because it is
             ' still open.
             Me.OleDbDataAdapter1.InsertCommand.Connection.Close()
@@ -69,8 +69,8 @@ Public Class frmAddDars
             Me.OleDbDataAdapter1.InsertCommand.Connection.Open()
             Me.OleDbDataAdapter1.InsertCommand.ExecuteNonQuery()
             Me.OleDbDataAdapter1.InsertCommand.Connection.Close()
-        Catch ox As OleDb.OleDbException
-            MsgBox(ox.Message)
+        Catch ex As OleDb.OleDbException
+            MsgBox(ex.Message)
             Me.OleDbDataAdapter1.InsertCommand.Connection.Close()
             Return False
         End Try
@@ -85,8 +85,8 @@ Public Class frmAddDars
         Try
             ' Fill opens and closes the connection on its own.
             Me.OleDbDataAdapter1.Fill(Me.DataSet11.Dars)
-        Catch ox As OleDb.OleDbException
-            MsgBox(ox.Message)
+        Catch ex As OleDb.OleDbException
+            MsgBox(ex.Message)
             Me.OleDbDataAdapter1.InsertCommand.Connection.Close()
             Return False
         End Try
@@ -144,7 +144,7 @@ Public Class frmAddDars
 
     End Sub
     
-    Private Sub frmAddStud_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAddDars_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer's Jet connection string. This must run before Select_Dars, which
         ' reads through this connection.
         Me.OleDbConnection1.ConnectionString = _
@@ -163,7 +163,7 @@ Public Class frmAddDars
     End Sub
 
 
-    Private Sub txtStudId_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub txtId_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                     Handles txtId.TextChanged
 
     End Sub

@@ -119,7 +119,7 @@ Public Class frmAddOstad
 
     End Sub
 
-    Private Sub frmAddStud_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAddOstad_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer's connection string before any command runs, since all commands
         ' share this connection.
         OleDbConnection1.ConnectionString = "Integrated Security=SSPI;Initial Catalog=University;Provider=SQLOLEDB.1"
