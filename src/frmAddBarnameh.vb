@@ -228,7 +228,7 @@ Public Class frmAddBarnameh
     End Sub
 
     Private Sub txtZarfiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZarfiyat.KeyPress
-        If (Not Char.IsDigit(e.KeyChar)) And (Convert.ToInt16(e.KeyChar) <> 8) Then
+        If (Not Char.IsDigit(e.KeyChar)) And (e.KeyChar <> ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub

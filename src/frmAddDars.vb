@@ -180,8 +180,8 @@ Public Class frmAddDars
 
     Private Sub txtVahed_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
         Handles txtVahed.KeyPress
-        ' Code 8 is Backspace; any other non-digit key is discarded.
-        If Not Char.IsDigit(e.KeyChar) And Convert.ToInt16(e.KeyChar) <> 8 Then
+        ' Any key but a digit or Backspace is discarded.
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub

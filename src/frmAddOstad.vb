@@ -135,8 +135,8 @@ Public Class frmAddOstad
     End Sub
 
     Private Sub txtOstadId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOstadId.KeyPress
-        ' Digits and Backspace (code 8) are the only keys allowed through.
-        If Not (Char.IsDigit(e.KeyChar) Or Convert.ToInt16(e.KeyChar) = 8) Then
+        ' Digits and Backspace are the only keys allowed through.
+        If Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
 

@@ -178,9 +178,8 @@ Public Class frmAddStud
     End Sub
 
     Private Sub txtStudId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStudId.KeyPress
-        ' Character code 8 is Backspace. Any other key that is not a digit is dropped by setting
-        ' Handled.
-        If Not Char.IsDigit(e.KeyChar) And Not Convert.ToInt16(e.KeyChar) = 8 Then
+        ' Any key but a digit or Backspace is dropped by setting Handled.
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -188,7 +187,7 @@ Public Class frmAddStud
     Private Sub txtMoadel_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMoadel.KeyPress
         ' This is the same filter as the student number, but a decimal point is also let through
         ' for the average.
-        If Not Char.IsDigit(e.KeyChar) And Not Convert.ToInt16(e.KeyChar) = 8 And Not e.KeyChar = "." Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "." Then
             e.Handled = True
         End If
     End Sub
