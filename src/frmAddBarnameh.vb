@@ -185,10 +185,7 @@ Public Class frmAddBarnameh
         ' An empty Tag means a new entry; otherwise Tag holds the Id of the timetable entry being
         ' edited.
         If Me.Tag = "" Then
-            Dim bln As Boolean
-            bln = Insert(txtDarsId.Text, txtOstadId.Text, txtZarfiyat.Text, txtQuizDate.Text)
-
-            If bln Then
+            If Insert(txtDarsId.Text, txtOstadId.Text, txtZarfiyat.Text, txtQuizDate.Text) Then
                 MsgBox("اطلاعات با موفقيت ثبت شد")
                 ' After a successful insert, the form is cleared for the next entry instead of
                 ' closing.
@@ -196,11 +193,9 @@ Public Class frmAddBarnameh
                 Exit Sub
             End If
         Else
-            Dim bln As Boolean
-            bln = Edit(Convert.ToString(Me.Tag), txtDarsId.Text, _
+            If Edit(Convert.ToString(Me.Tag), txtDarsId.Text, _
                                         txtOstadId.Text, _
-                                         txtZarfiyat.Text, txtQuizDate.Text)
-            If bln Then Me.Close()
+                                         txtZarfiyat.Text, txtQuizDate.Text) Then Me.Close()
 
         End If
 

@@ -131,14 +131,12 @@ Public Class frmAddStud
             MsgBox("معدل ترم را صحيح وارد کنيد")
             Return
         End If
-        Dim bln As Boolean
         ' An empty Tag means a new student. Otherwise Tag holds the student number of the record
         ' being edited.
         If Me.Tag = "" Then
-            bln = Insert(txtStudId.Text, txtName.Text, txtFamily.Text, txtFather.Text, txtReshteh.Text, txtMoadel.Text)
             ' After an insert the form stays open and is cleared for the next entry. An edit
             ' closes the form instead.
-            If bln Then
+            If Insert(txtStudId.Text, txtName.Text, txtFamily.Text, txtFather.Text, txtReshteh.Text, txtMoadel.Text) Then
                 MsgBox("اطلاعات دانشجو با موفقيت ثبت شد")
                 txtStudId.Text = ""
                 txtName.Text = ""
@@ -149,9 +147,8 @@ Public Class frmAddStud
                 txtStudId.Focus()
             End If
         Else
-            bln = Edit(Convert.ToString(Me.Tag), txtStudId.Text, txtName.Text, txtFamily.Text, _
-             txtFather.Text, txtReshteh.Text, txtMoadel.Text)
-            If bln Then
+            If Edit(Convert.ToString(Me.Tag), txtStudId.Text, txtName.Text, txtFamily.Text, _
+             txtFather.Text, txtReshteh.Text, txtMoadel.Text) Then
                 Me.Close()
             End If
         End If
