@@ -74,7 +74,7 @@ Public Class RuleTests
         Dim stud As frmAddStud = Open(Of frmAddStud)()
         Dim boxes As TextBox() = {stud.txtStudId, stud.txtMoadel, Open(Of frmAddOstad)().txtOstadId,
                                   Open(Of frmAddDars)().txtVahed, Open(Of frmAddBarnameh)().txtZarfiyat}
-        Assert.All(boxes, Sub(box) Assert.True(Takes(box, "5"c) And Takes(box, Chr(8)) And Not Takes(box, "a"c)))
+        Assert.All(boxes, Sub(box) Assert.True(Takes(box, "5"c) And Takes(box, ControlChars.Back) And Not Takes(box, "a"c)))
         Assert.True(Takes(stud.txtMoadel, "."c))
         Assert.False(Takes(stud.txtStudId, "."c))
     End Sub
